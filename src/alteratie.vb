@@ -20,7 +20,7 @@ Public Class alteratie
     End Sub
 
     Private Sub NotiuniGeneraleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotiuniGeneraleToolStripMenuItem.Click
-        activareform(notiuni)
+        activareform(despre)
     End Sub
 
     Private Sub SemneConsonanteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SemneConsonanteToolStripMenuItem.Click
@@ -51,13 +51,16 @@ Public Class alteratie
         Dialog1.Show()
     End Sub
 
-    Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SemneDeAlteratieToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, TactulToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, ClasmaToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click
+    Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SemneDeAlteratieToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, TactulToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, ClasmaToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, SemneVocaliceSimpleToolStripMenuItem1.Click
 
         Dim x As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         ' Routing goes by the item's visible Text, so renaming a menu entry in the designer
         ' silently stops its navigation. An item whose text matches no case, such as this form's
         ' own "Semne de alteratie" entry, does nothing.
         Select Case x.Text
+
+            Case "Semne vocalice simple"
+                activareform(simple)
 
             Case "Semne vocalice compuse"
                 activareform(comp)

@@ -44,12 +44,13 @@ Public Class despre
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClasmaToolStripMenuItem.Click, _
         DigorgonulSiTrigorgonulToolStripMenuItem.Click, _
         SemneTimporaleToolStripMenuItem1.Click, SemneVocaliceCompuseToolStripMenuItem.Click, _
-        TactulToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, SemneDeAlteratieToolStripMenuItem.Click
+        TactulToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, SemneDeAlteratieToolStripMenuItem.Click, SemneVocaliceSimpleToolStripMenuItem1.Click
         ' The cast assumes every event wired to this handler comes from a ToolStripMenuItem.
         Dim ok As ToolStripMenuItem = sender
         ' Routing goes by the item's displayed Text, so changing a menu caption in the designer
         ' without changing the matching Case here makes that click do nothing.
         Select Case ok.Text
+            Case "Semne vocalice simple" : activareform(simple)
             Case "Semne vocalice compuse" : activareform(comp)
             Case "Semne timporale"
                 activareform(temporale)
