@@ -50,8 +50,9 @@ Public Class LessonTests
 
     <Test>
     Public Sub EveryLessonItemOfEveryLessonMenuShowsItsLessonAndHidesTheCurrentOne()
-        For Each current As Form In Lessons.Values.Where(Function(f) Not TypeOf f Is Psaltica.Clasma)
-            For Each item In Lessons()
+        Dim items As Dictionary(Of String, Form) = Lessons()
+        For Each current As Form In items.Values.Where(Function(f) Not TypeOf f Is Psaltica.Clasma)
+            For Each item In items
                 If item.Value Is current Then Continue For
                 current.Show()
                 Pump()
