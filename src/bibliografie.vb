@@ -1,7 +1,8 @@
 Public Class bibliografie
 
     Sub VisitLink2()
-        LinkLabel1.LinkVisited = True
+        LinkLabel3.LinkVisited = True
+        LinkLabel4.LinkVisited = True
         System.Diagnostics.Process.Start("http://www.sophia.ro")
     End Sub
 
@@ -11,7 +12,7 @@ Public Class bibliografie
     End Sub
 
     Sub VisitLink3()
-        LinkLabel1.LinkVisited = True
+        LinkLabel5.LinkVisited = True
         System.Diagnostics.Process.Start("http://www.librariasophia.ro/cartea-carte/99-gramatica-muzicii-psaltice-lungu-nicolae-prof.-costea-grigore-pr.-prof.-croitoru-ion-prof..html")
     End Sub
 

@@ -34,7 +34,7 @@ Public Class compuse2
     End Sub
 
     Private Sub inchide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles inchide.Click
-        If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox8.Text <> "" And ComboBox5.Text <> "" And ComboBox9.Text <> "" And ComboBox7.Text <> "" Then
+        If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text <> "" And ComboBox8.Text <> "" And ComboBox5.Text <> "" And ComboBox9.Text <> "" And ComboBox7.Text <> "" Then
             'Daca selectam toate optiunile atunci q=true ceea ce ne va permite sa afisam textul"felicitari. Tot ce ai 
             'ales este corect"
             q = True
