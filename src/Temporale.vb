@@ -65,9 +65,8 @@ Public Class temporale
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TactulToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, SemneDeAlteratieToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, SemneVocaliceCompuseToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, ClasmaToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click
         ' Every event in the Handles list comes from a ToolStripMenuItem, so the cast holds.
         ' Adding a handler for another control type would throw here.
-        Dim x As ToolStripMenuItem = DirectCast(sender, ToolStripMenuItem)
-        Dim temp As String = x.Text
-        Select Case temp
+        Dim item As ToolStripMenuItem = sender
+        Select Case item.Text
             Case "Semne vocalice compuse"
                 activareform(comp)
             Case "Clasma"

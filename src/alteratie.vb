@@ -53,11 +53,11 @@ Public Class alteratie
 
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SemneDeAlteratieToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, TactulToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, ClasmaToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, SemneVocaliceSimpleToolStripMenuItem1.Click
 
-        Dim x As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
+        Dim item As ToolStripMenuItem = sender
         ' Routing goes by the item's visible Text, so renaming a menu entry in the designer
         ' silently stops its navigation. An item whose text matches no case, such as this form's
         ' own "Semne de alteratie" entry, does nothing.
-        Select Case x.Text
+        Select Case item.Text
 
             Case "Semne vocalice simple"
                 activareform(simple)

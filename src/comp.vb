@@ -89,12 +89,10 @@ Public Class comp
     ''' text is changed or translated, the item matches no case and the click silently does nothing.
     ''' </summary>
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TactulToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, ClasmaToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, SemneDeAlteratieToolStripMenuItem.Click
-        Dim strText As String
         ' Every event wired to this handler comes from a ToolStripMenuItem. Wiring a different
         ' sender here would make this cast throw.
-        Dim item As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
-        strText = item.Text
-        Select Case strText
+        Dim item As ToolStripMenuItem = sender
+        Select Case item.Text
             Case "Semne timporale"
                 activareform(temporale)
             Case "Clasma"

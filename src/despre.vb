@@ -46,10 +46,10 @@ Public Class despre
         SemneTimporaleToolStripMenuItem1.Click, SemneVocaliceCompuseToolStripMenuItem.Click, _
         TactulToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, SemneDeAlteratieToolStripMenuItem.Click, SemneVocaliceSimpleToolStripMenuItem1.Click
         ' The cast assumes every event wired to this handler comes from a ToolStripMenuItem.
-        Dim ok As ToolStripMenuItem = sender
+        Dim item As ToolStripMenuItem = sender
         ' Routing goes by the item's displayed Text, so changing a menu caption in the designer
         ' without changing the matching Case here makes that click do nothing.
-        Select Case ok.Text
+        Select Case item.Text
             Case "Semne vocalice simple" : activareform(simple)
             Case "Semne vocalice compuse" : activareform(comp)
             Case "Semne timporale"

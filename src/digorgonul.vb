@@ -60,11 +60,10 @@ Public Class digorgonul
 
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SemneDeAlteratieToolStripMenuItem.Click, TactulToolStripMenuItem.Click, ClasmaToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, GlasurileBisericeştiToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click
         ' Every event wired here comes from a ToolStripMenuItem, so this cast holds.
-        Dim toolclick As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
-        Dim mob As String = toolclick.Text
+        Dim item As ToolStripMenuItem = sender
         ' Dispatch matches the menu text from the resources exactly. Any item whose text matches
         ' no case does nothing.
-        Select Case mob
+        Select Case item.Text
 
 
             Case "Semne vocalice compuse"

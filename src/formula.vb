@@ -61,10 +61,10 @@ Public Class formula
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SemneDeAlteratieToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, ClasmaToolStripMenuItem.Click, TactulToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, GlasurileBisericeştiToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click
         ' Only menu items are wired to this handler, so the cast holds; any other sender would
         ' throw.
-        Dim t As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
+        Dim item As ToolStripMenuItem = sender
         ' Dispatch goes by the caption, which is loaded from the resource file. A caption that
         ' matches no case does nothing, so renaming or translating a menu item breaks its branch.
-        Select Case t.Text
+        Select Case item.Text
             Case "Semne vocalice compuse"
                 activareform(comp)
             Case "Semne timporale"

@@ -15,7 +15,7 @@ Public Class glasurile
     Private Sub activareform(ByVal x As Form)
         x.Show()
         x.Focus()
-        If x.WindowState <> WindowState.Normal Then x.WindowState = FormWindowState.Normal
+        If x.WindowState <> FormWindowState.Normal Then x.WindowState = FormWindowState.Normal
         Me.Hide()
     End Sub
 
@@ -65,11 +65,11 @@ Public Class glasurile
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SemneDeAlteratieToolStripMenuItem.Click, TactulToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, ClasmaToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, FormuleleGlasurilorToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click
         ' Every event wired to this handler comes from a ToolStripMenuItem, so the cast from
         ' sender holds.
-        Dim data As System.Windows.Forms.ToolStripMenuItem = sender
+        Dim item As ToolStripMenuItem = sender
         ' The choice rests on the item's visible caption, which is loaded from resources, so a
         ' caption edited there no longer matches its case and the click falls to Case Else, which
         ' does nothing.
-        Select Case data.Text
+        Select Case item.Text
             Case "Semne vocalice compuse"
                 activareform(comp)
             Case "Semne timporale"

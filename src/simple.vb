@@ -82,8 +82,8 @@ Public Class simple
         ' Dispatch uses the menu Text, which comes from the resource file, so changing a caption
         ' there silently stops that item from opening anything. Text that matches no case does
         ' nothing. The cast assumes only menu items are wired to this handler.
-        Dim this As ToolStripMenuItem = sender
-        Select Case this.Text
+        Dim item As ToolStripMenuItem = sender
+        Select Case item.Text
             Case "Semne vocalice compuse"
                 activareform(comp)
             Case "Semne timporale"

@@ -59,9 +59,8 @@ Public Class tactul
     ''' stops it opening its lesson.
     ''' </summary>
     Private Sub SemneDeAlteratieToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SemneDeAlteratieToolStripMenuItem.Click, GlasurileBisericeştiToolStripMenuItem.Click, TactulToolStripMenuItem.Click, DigorgonulSiTrigorgonulToolStripMenuItem.Click, SemneVocaliceCompuseToolStripMenuItem.Click, ClasmaToolStripMenuItem.Click, SemneTimporaleToolStripMenuItem1.Click, FormuleleGlasurilorToolStripMenuItem.Click
-        Dim toolStrip As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
-        Dim menuText As String = toolStrip.Text
-        Select Case menuText
+        Dim item As ToolStripMenuItem = sender
+        Select Case item.Text
             Case "Semne vocalice compuse"
                 activareform(comp)
             Case "Semne timporale"
