@@ -14,7 +14,7 @@ Public Class comp
     ''' Hide does not raise FormClosing, so leaving through the menu keeps this form alive. Only a
     ''' real close brings notiuni back.
     ''' </summary>
-    Private Sub intro_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub comp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         notiuni.Show()
     End Sub
 

@@ -53,7 +53,7 @@ Public Class notiuni
         activareform(alteratie)
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles consonant.Click
+    Private Sub consonant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles consonant.Click
         Dialog1.Show()
     End Sub
 

@@ -1,6 +1,6 @@
 Public Class simple
 
-    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub simple_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Runs on every close attempt, bringing back the main lesson screen.
         notiuni.Show()
     End Sub
