@@ -1,9 +1,9 @@
 Public Class compuse2
 
-    Dim q As Boolean ' instrumentul "q" foloseste la testarea rezultatului 
-    ' 1. daca toate rezultatele sunt corecte atunci "q" trece pe true si se va afisa rezultatul
+    Dim toatecorecte As Boolean ' instrumentul "toatecorecte" foloseste la testarea rezultatului 
+    ' 1. daca toate rezultatele sunt corecte atunci "toatecorecte" trece pe true si se va afisa rezultatul
     '    "felicitari. Toate rezultatele sunt corecte".
-    '2. daca un rezultat este gresit atunci "q" trece pe false
+    '2. daca un rezultat este gresit atunci "toatecorecte" trece pe false
 
     Dim corectitudine As String
 
@@ -11,7 +11,7 @@ Public Class compuse2
     ''' Expected answers in checking order: index 0 goes with ComboBox1, then ComboBox2, 3, 4, 5, 7,
     ''' 8 and 9, so index 5 is ComboBox7 and index 7 is ComboBox9.
     ''' </summary>
-    Dim r() As String = {"Ni", "Vu", "Pa", "Ga", "Vu", "Ga", "Ni'", "Ni'"} 'acest utilaj va lua ca valoare fiecare 
+    Dim raspunsuri() As String = {"Ni", "Vu", "Pa", "Ga", "Vu", "Ga", "Ni'", "Ni'"} 'acest utilaj va lua ca valoare fiecare 
     'rezultat
 
     Dim numar As Integer      'Acest utilaj este folosit pentru a selecta pe rand fiecare element al matricei de la 
@@ -19,25 +19,25 @@ Public Class compuse2
 
     Private Sub verifica(ByVal alegerea As String, ByVal textul As Label)
         ' Case and surrounding spaces are ignored, so a typed "ni' " matches "Ni'".
-        If Trim(alegerea.ToLower) = Trim(r(numar).ToLower) Then
+        If Trim(alegerea.ToLower) = Trim(raspunsuri(numar).ToLower) Then
             textul.Text = "corect"
 
         Else
-            q = False
+            toatecorecte = False
             textul.Text = "incorect"
             textul.ForeColor = Color.Olive
 
         End If
-        ' Each call moves to the next expected answer, so the calls must follow the order of r.
+        ' Each call moves to the next expected answer, so the calls must follow the order of raspunsuri.
         numar = numar + 1
 
     End Sub
 
     Private Sub inchide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles inchide.Click
         If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text <> "" And ComboBox8.Text <> "" And ComboBox5.Text <> "" And ComboBox9.Text <> "" And ComboBox7.Text <> "" Then
-            'Daca selectam toate optiunile atunci q=true ceea ce ne va permite sa afisam textul"felicitari. Tot ce ai 
+            'Daca selectam toate optiunile atunci toatecorecte=true ceea ce ne va permite sa afisam textul"felicitari. Tot ce ai 
             'ales este corect"
-            q = True
+            toatecorecte = True
             ' Restart at the first answer on every click; without this a second check would read
             ' past index 7.
             numar = 0
@@ -49,8 +49,8 @@ Public Class compuse2
             verifica(ComboBox7.Text, e7)
             verifica(ComboBox8.Text, e8)
             verifica(ComboBox9.Text, e9)
-            ' q stays True only if none of the eight calls found a mismatch.
-            If q Then
+            ' toatecorecte stays True only if none of the eight calls found a mismatch.
+            If toatecorecte Then
                 MsgBox("Felicitari. Toate rezultatele sunt corecte")
             End If
 

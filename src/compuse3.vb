@@ -1,23 +1,23 @@
 Public Class compuse3
-    Dim q As Boolean 'verifica daca toate rezultatele sunt care trebuie
+    Dim toatecorecte As Boolean 'verifica daca toate rezultatele sunt care trebuie
     Dim corectitudine As String
     ''' <summary>
     ''' Expected notes, in the same order as the verifica calls in inchide_Click: ComboBox1, 2, 3,
     ''' 5, 6, 7, 8, 9. Reordering either side shifts every answer.
     ''' </summary>
-    Dim r() As String = {"Ni", "Pa", "Ni", "Ni", "Ga", "Ni", "Di", "Ni"}
+    Dim raspunsuri() As String = {"Ni", "Pa", "Ni", "Ni", "Ga", "Ni", "Di", "Ni"}
     Dim numar As Integer
 
 
     ''' <summary>
-    ''' Compares one pick with r(numar), ignoring case and outer spaces, then advances numar, so
+    ''' Compares one pick with raspunsuri(numar), ignoring case and outer spaces, then advances numar, so
     ''' each call takes the next expected note.
     ''' </summary>
     Private Sub verifica(ByVal alegerea As String, ByVal textul As Label)
-        If Trim(alegerea.ToLower) = Trim(r(numar).ToLower) Then
+        If Trim(alegerea.ToLower) = Trim(raspunsuri(numar).ToLower) Then
             textul.Text = "corect"
         Else
-            q = False
+            toatecorecte = False
             textul.Text = "incorect"
             ' Only a wrong answer changes the colour; stergetext sets it back to black.
             textul.ForeColor = Color.Olive
@@ -28,9 +28,9 @@ Public Class compuse3
     Private Sub inchide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles inchide.Click
         If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox8.Text <> "" And ComboBox6.Text <> "" And ComboBox5.Text <> "" And ComboBox9.Text <> "" And ComboBox7.Text <> "" Then
             ' Starts true; any wrong pick clears it.
-            q = True
+            toatecorecte = True
             ' Reset on every click; without it a second check would read past the eight entries of
-            ' r.
+            ' raspunsuri.
             numar = 0
             verifica(ComboBox1.Text, e1)
             verifica(ComboBox2.Text, e2)
@@ -40,7 +40,7 @@ Public Class compuse3
             verifica(ComboBox7.Text, e7)
             verifica(ComboBox8.Text, e8)
             verifica(ComboBox9.Text, e9)
-            If q = True Then
+            If toatecorecte = True Then
                 MsgBox("Felicitari. Toate rezultatele sunt corecte")
             End If
         Else

@@ -1,16 +1,16 @@
 Public Class compuse4
-    Dim q As Boolean
+    Dim toatecorecte As Boolean
     ''' <summary>
     ''' Answer key by position: entry n is the note that the sign above ComboBox n+1 leads to,
     ''' counted from Pa in Label8.
     ''' </summary>
-    Dim r() As String = {"Pa", "Ke", "Vu", "Zo", "Ga"}
+    Dim raspunsuri() As String = {"Pa", "Ke", "Vu", "Zo", "Ga"}
     Dim numar As Integer
     Private Sub verifica(ByVal alegerea As String, ByVal textul As Label)
-        If Trim(alegerea.ToLower) = Trim(r(numar).ToLower) Then
+        If Trim(alegerea.ToLower) = Trim(raspunsuri(numar).ToLower) Then
             textul.Text = "corect"
         Else
-            q = False
+            toatecorecte = False
             textul.Text = "incorect"
             textul.ForeColor = Color.Olive
         End If
@@ -18,14 +18,14 @@ Public Class compuse4
     End Sub
     Private Sub inchide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles inchide.Click
         If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text <> "" And ComboBox5.Text <> "" Then
-            q = True
+            toatecorecte = True
             numar = 0
             verifica(ComboBox1.Text, e1)
             verifica(ComboBox2.Text, e2)
             verifica(ComboBox3.Text, e3)
             verifica(ComboBox4.Text, e4)
             verifica(ComboBox5.Text, e5)
-            If q = True Then
+            If toatecorecte = True Then
                 MsgBox("Felicitari. Toate rezultatele sunt corecte")
             End If
         Else

@@ -1,17 +1,17 @@
 Public Class exercitiul1
-    Dim q As Boolean
+    Dim toatecorecte As Boolean
     Dim corectitudine As String
     ''' <summary>
     ''' Answer key by position: entry n is the expected name for ComboBox n+1.
     ''' </summary>
-    Dim r() As String = {"Ga", "Pa", "Vu", "Ni", "Pa", "Vu", "Ga"}
+    Dim raspunsuri() As String = {"Ga", "Pa", "Vu", "Ni", "Pa", "Vu", "Ga"}
     Dim numar As Integer
     Private Sub verifica(ByVal alegerea As String, ByVal textul As Label)
         ' Ignores case and surrounding spaces, so " pa" matches "Pa".
-        If Trim(alegerea.ToLower) = Trim(r(numar).ToLower) Then
+        If Trim(alegerea.ToLower) = Trim(raspunsuri(numar).ToLower) Then
             textul.Text = "corect"
         Else
-            q = False
+            toatecorecte = False
             textul.Text = "incorect"
             textul.ForeColor = Color.Olive
         End If
@@ -19,12 +19,12 @@ Public Class exercitiul1
     End Sub
     Private Sub inchide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles inchide.Click
         If ComboBox1.Text <> "" And ComboBox2.Text <> "" And ComboBox3.Text <> "" And ComboBox4.Text <> "" And ComboBox5.Text <> "" And ComboBox6.Text <> "" And ComboBox7.Text <> "" Then
-            q = True
+            toatecorecte = True
             ' Reset before every check. Each verifica call advances numar once, so a second press
-            ' without this would index past the seven keys in r.
+            ' without this would index past the seven keys in raspunsuri.
             numar = 0
             ' Keep these calls in ComboBox1 to ComboBox7 order, because each one uses the next
-            ' entry of r.
+            ' entry of raspunsuri.
             verifica(ComboBox1.Text, e1)
             verifica(ComboBox2.Text, e2)
             verifica(ComboBox3.Text, e3)
@@ -32,7 +32,7 @@ Public Class exercitiul1
             verifica(ComboBox5.Text, e5)
             verifica(ComboBox6.Text, e6)
             verifica(ComboBox7.Text, e7)
-            If q = True Then
+            If toatecorecte = True Then
                 MsgBox("Felicitari. Toate rezultatele sunt corecte")
             End If
         Else
